@@ -82,6 +82,10 @@ Public Class MainWindow
         End If
     End Sub
     Private Sub detectKeyPress(sender As Object, all As PS4KeyboardState) Handles PS4KB.KeyPressed, KL.KeyPressed
+        ' A key press on an empty message starts a new one.
+        If Message = "" Then
+            Message = "T_A"
+        End If
         Tempmsg("_BUTTONS_" + all.GetKeyIdFromName(sender.Name).ToString + "#")
 
     End Sub
