@@ -42,6 +42,8 @@ Partial Class MainWindow
         Me.SendXbox = New System.Windows.Forms.Timer(Me.components)
         Me.bluetoothtimer = New System.Windows.Forms.Timer(Me.components)
         Me.SendPS = New System.Windows.Forms.Timer(Me.components)
+        Me.pb = New System.Windows.Forms.ProgressBar()
+        Me.tb = New System.Windows.Forms.TextBox()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -160,12 +162,33 @@ Partial Class MainWindow
         Me.SendPS.Enabled = True
         Me.SendPS.Interval = 13
         '
+        'pb
+        '
+        Me.pb.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.pb.Location = New System.Drawing.Point(0, 559)
+        Me.pb.Name = "pb"
+        Me.pb.Size = New System.Drawing.Size(1030, 23)
+        Me.pb.TabIndex = 2
+        '
+        'tb
+        '
+        Me.tb.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.tb.Location = New System.Drawing.Point(0, 582)
+        Me.tb.Multiline = True
+        Me.tb.Name = "tb"
+        Me.tb.ReadOnly = True
+        Me.tb.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.tb.Size = New System.Drawing.Size(1030, 130)
+        Me.tb.TabIndex = 3
+        '
         'MainWindow
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Black
         Me.ClientSize = New System.Drawing.Size(1030, 712)
+        Me.Controls.Add(Me.pb)
+        Me.Controls.Add(Me.tb)
         Me.Controls.Add(Me.MenuStrip1)
         Me.DoubleBuffered = True
         Me.Name = "MainWindow"
@@ -195,5 +218,7 @@ Partial Class MainWindow
     Friend WithEvents StartBluetoothToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LayoutSelectorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pb As System.Windows.Forms.ProgressBar
+    Friend WithEvents tb As System.Windows.Forms.TextBox
 
 End Class

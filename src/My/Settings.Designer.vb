@@ -38,6 +38,18 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("COM3")>  _
+        Public Property PortName() As String
+            Get
+                Return CType(Me("PortName"),String)
+            End Get
+            Set
+                Me("PortName") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
