@@ -53,6 +53,7 @@ Public Class MainWindow
         KL = New PS4KeyboardState(200, 100, 1000, layoutList)
         PS4KB = New PS4KeyboardState(2000, 200, 1000, layoutList, True)
 
+        Me.Controls.Add(KL)
         Me.Controls.Add(PS4KB)
 
         Me.FilePath = ""
@@ -70,6 +71,7 @@ Public Class MainWindow
         ' WriteToFile. The flag is cleared after one save, so each click saves once.
         If all.Name = "layout" And WriteToFile Then
             Using writer As New StreamWriter("Layout.txt", False)
+                writer.Write(NrToWrite)
                 all.SaveLayout()
                 KL.HowToRestoreLayout = path.ToString()
                 writer.Dispose()
@@ -133,7 +135,7 @@ Public Class MainWindow
 
     End Sub
 
-    Private Sub LayoutSaveMenuItem_Click(sender As Object, e As EventArgs) Handles LayoutSaveMenuItem.Click, LayoutSaveMenuItem1.Click
+    Private Sub LayoutSaveMenuItem_Click(sender As Object, e As EventArgs) Handles LayoutSaveMenuItem1.Click, ToolStripMenuItem1.Click
         ' Takes the last character of the clicked item's text, so the items "1" and "2" give
         ' layout number 1 or 2.
         NrToWrite = sender.ToString.Substring(sender.ToString.Length - 1)
