@@ -8,7 +8,7 @@ mkdir -p "$root/stubs/bin"
 gcc -shared -fPIC -o "$root/stubs/bin/ptymodem.so" "$root/stubs/ptymodem.c" -ldl
 run=$(mktemp -d)
 "$root/stubs/microcontroller.sh" "$run/tty" &
-trap 'kill $!' EXIT
+trap 'kill $! 2>/dev/null' EXIT
 while [ ! -e "$run/tty" ]; do sleep 0.1; done
 
 # PortName names the stand-in. Mono takes a user-scoped setting only from the local user.config
