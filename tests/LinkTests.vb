@@ -3,7 +3,7 @@ Imports System.IO
 Public Class LinkTests
 
     <Fact>
-    Public Sub PairWithNoSuchPortSaysSoAndSendsNothing()
+    Public Sub PairWithNoSuchPortSaysWhyAndEmptiesTheBar()
         Dim window As MainWindow = ShownWindow()
         Dim portName As String = Path.Combine(Environment.CurrentDirectory, "no-such-port")
         Global.WindowsApplication1.My.Settings.PortName = portName
