@@ -7,11 +7,9 @@ Public Class MainWindow
 
     Public Property kaas As TextBox
     Sub Tempmsg(msg As String)
-        ' Appends only while Message is exactly "T_A"; any other value drops msg. For example,
-        ' "T_A" plus "_BUTTONS_3#" gives "T_A_BUTTONS_3#".
-        If Message = "T_A" Then
-            Message = "T_A" + msg
-        End If
+        ' Each key press adds one "T_A" command, so "_BUTTONS_3#" gives "T_A_BUTTONS_3#", and a
+        ' second key before the send follows it, as in "T_A_BUTTONS_3#T_A_BUTTONS_4#".
+        Message += "T_A" + msg
 
 
     End Sub
@@ -84,10 +82,6 @@ Public Class MainWindow
         End If
     End Sub
     Private Sub detectKeyPress(sender As Object, all As PS4KeyboardState) Handles PS4KB.KeyPressed, KL.KeyPressed
-        ' A key press on an empty message starts a new one.
-        If Message = "" Then
-            Message = "T_A"
-        End If
         Tempmsg("_BUTTONS_" + all.GetKeyIdFromName(sender.Name).ToString + "#")
 
     End Sub

@@ -14,12 +14,12 @@ Public Class KeypadTests
     End Sub
 
     <Fact>
-    Public Sub KeyPressIsSentOnDeselectAndASecondPressBeforeIsDropped()
+    Public Sub KeyPressesBeforeTheDeselectAreSentTogether()
         Dim window As MainWindow = ShownWindow()
         DirectCast(window.PS4KB.Controls("rondje"), Button).PerformClick()
         DirectCast(window.PS4KB.Controls("kruisje"), Button).PerformClick()
         PumpUntil(Function() window.tb.Text <> "")
-        Assert.Equal("Not sent (not connected): T_A_BUTTONS_1#", window.tb.Lines(0))
+        Assert.Equal("Not sent (not connected): T_A_BUTTONS_1#T_A_BUTTONS_3#", window.tb.Lines(0))
         Assert.Equal("", window.Message)
         window.Dispose()
     End Sub
