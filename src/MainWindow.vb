@@ -86,7 +86,7 @@ Public Class MainWindow
 
     End Sub
 
-    Private Sub SwitchToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SwitchToolStripMenuItem.Click
+    Private Sub StandardKeyboardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StandardKeyboardToolStripMenuItem.Click
 
         Me.PS4KB.Visible = True
 

@@ -48,13 +48,16 @@ Public Class KeypadTests
     End Sub
 
     <Fact>
-    Public Sub SwitchShowsTheSecondKeypad()
+    Public Sub SwitchShowsTheSecondKeypadAndKeyboardTheFirst()
         Dim window As MainWindow = ShownWindow()
         Assert.True(window.PS4KB.Visible)
         window.SwitchToolStripMenuItem.PerformClick()
         Assert.False(window.PS4KB.Visible)
         Assert.True(window.KL.Visible)
         Assert.Same(window, window.KL.Parent)
+        window.StandardKeyboardToolStripMenuItem.PerformClick()
+        Assert.True(window.PS4KB.Visible)
+        Assert.False(window.KL.Visible)
         window.Dispose()
     End Sub
 
