@@ -5,6 +5,8 @@ Public Class LayoutTests
     <Fact>
     Public Sub SavedLayoutIsRestoredAtTheNextStart()
         Dim window As MainWindow = ShownWindow()
+        ' Opening the "Layout" menu arms nothing; its item "2" does.
+        window.LayoutSaveMenuItem.PerformClick()
         window.ToolStripMenuItem1.PerformClick()
         RightClick(window.PS4KB.Controls("rondje"))
         Assert.Equal("2", File.ReadAllText("Layout.txt"))
