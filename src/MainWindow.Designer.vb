@@ -34,7 +34,7 @@ Partial Class MainWindow
         Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LayoutSelectorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LayoutSaveMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LayoutSaveMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.SwitchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.cbNewLine = New System.Windows.Forms.CheckBox()
         Me.SerialPort1 = New System.IO.Ports.SerialPort(Me.components)
@@ -97,7 +97,7 @@ Partial Class MainWindow
         '
         'LayoutSaveMenuItem
         '
-        Me.LayoutSaveMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LayoutSaveMenuItem1, Me.ToolStripMenuItem1})
+        Me.LayoutSaveMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LayoutSaveMenuItem1, Me.LayoutSaveMenuItem2})
         Me.LayoutSaveMenuItem.Name = "LayoutSaveMenuItem"
         Me.LayoutSaveMenuItem.Size = New System.Drawing.Size(139, 22)
         Me.LayoutSaveMenuItem.Text = "Layout"
@@ -121,11 +121,11 @@ Partial Class MainWindow
         Me.LayoutSaveMenuItem1.Size = New System.Drawing.Size(152, 22)
         Me.LayoutSaveMenuItem1.Text = "1"
         '
-        'ToolStripMenuItem1
+        'LayoutSaveMenuItem2
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem1.Text = "2"
+        Me.LayoutSaveMenuItem2.Name = "LayoutSaveMenuItem2"
+        Me.LayoutSaveMenuItem2.Size = New System.Drawing.Size(152, 22)
+        Me.LayoutSaveMenuItem2.Text = "2"
         '
         'SwitchToolStripMenuItem
         '
@@ -207,7 +207,7 @@ Partial Class MainWindow
     Friend WithEvents ConfigurationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LayoutSaveMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LayoutSaveMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LayoutSaveMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cbNewLine As System.Windows.Forms.CheckBox
     Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
     Friend WithEvents LatestMessage As System.Windows.Forms.Timer

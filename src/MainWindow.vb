@@ -121,7 +121,7 @@ Public Class MainWindow
 
     End Sub
 
-    Private Sub SwitchToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles SwitchToolStripMenuItem.Click
+    Private Sub SwitchToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SwitchToolStripMenuItem.Click
         PS4KB.Visible = False
         KL.Visible = True
         Me.KL.StartBluetooth()
@@ -129,7 +129,7 @@ Public Class MainWindow
 
     End Sub
 
-    Private Sub LayoutSaveMenuItem_Click(sender As Object, e As EventArgs) Handles LayoutSaveMenuItem1.Click, ToolStripMenuItem1.Click
+    Private Sub LayoutSaveMenuItem_Click(sender As Object, e As EventArgs) Handles LayoutSaveMenuItem1.Click, LayoutSaveMenuItem2.Click
         ' Takes the last character of the clicked item's text, so the items "1" and "2" give
         ' layout number 1 or 2.
         NrToWrite = sender.ToString.Substring(sender.ToString.Length - 1)

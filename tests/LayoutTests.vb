@@ -7,7 +7,7 @@ Public Class LayoutTests
         Dim window As MainWindow = ShownWindow()
         ' Opening the "Layout" menu arms nothing; its item "2" does.
         window.LayoutSaveMenuItem.PerformClick()
-        window.ToolStripMenuItem1.PerformClick()
+        window.LayoutSaveMenuItem2.PerformClick()
         RightClick(window.PS4KB.Controls("rondje"))
         Assert.Equal("2", File.ReadAllText("Layout.txt"))
         Assert.Equal(window.PS4KB.ToString, String.Join(",", File.ReadAllLines("Layout2.txt")))
