@@ -60,17 +60,17 @@ Public Class MainWindow
     Private Property Content As String
     Private Property FilePath As String
 
-    Private Sub ContentChangedHandler(sender As Object, all As PS4KeyboardState, path As String) Handles KL.ContentChanged, PS4KB.ContentChanged
-        Content = all.ToString
+    Private Sub ContentChangedHandler(sender As Object, keypad As PS4KeyboardState, path As String) Handles KL.ContentChanged, PS4KB.ContentChanged
+        Content = keypad.ToString
         FilePath = path
 
         Me.Text = Content & " " + path.ToString
         ' Saves only for the control named "layout" and only after a save menu click armed
         ' WriteToFile. The flag is cleared after one save, so each click saves once.
-        If all.Name = "layout" And WriteToFile Then
+        If keypad.Name = "layout" And WriteToFile Then
             Using writer As New StreamWriter("Layout.txt", False)
                 writer.Write(NrToWrite)
-                all.SaveLayout()
+                keypad.SaveLayout()
                 KL.HowToRestoreLayout = path.ToString()
                 writer.Dispose()
                 TellMicrocontroller.SendMessage("New Layout Saved", pb, tb)
@@ -81,8 +81,8 @@ Public Class MainWindow
             KL.HowToRestoreLayout = path.ToString()
         End If
     End Sub
-    Private Sub detectKeyPress(sender As Object, all As PS4KeyboardState) Handles PS4KB.KeyPressed, KL.KeyPressed
-        Tempmsg("_BUTTONS_" + all.GetKeyIdFromName(sender.Name).ToString + "#")
+    Private Sub detectKeyPress(sender As Object, keypad As PS4KeyboardState) Handles PS4KB.KeyPressed, KL.KeyPressed
+        Tempmsg("_BUTTONS_" + keypad.GetKeyIdFromName(sender.Name).ToString + "#")
 
     End Sub
 
@@ -145,9 +145,8 @@ Public Class MainWindow
     End Sub
 
     Private Sub LayoutSelectorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LayoutSelectorToolStripMenuItem.Click
-        Dim l As LayOutSelector
-        l = New LayOutSelector
-        l.Show()
+        Dim selector As New LayOutSelector
+        selector.Show()
 
 
 

@@ -3,8 +3,8 @@ Imports System.IO
 Public Class PS4KeyboardState
     Inherits FlowLayoutPanel
 
-    Public Event KeyPressed(sender As Object, all As PS4KeyboardState)
-    Public Event ContentChanged(sender As Object, all As PS4KeyboardState, path As String)
+    Public Event KeyPressed(sender As Object, keypad As PS4KeyboardState)
+    Public Event ContentChanged(sender As Object, keypad As PS4KeyboardState, path As String)
     Public Event Deselect()
 
     Public Property HowToRestoreLayout As String = ""
