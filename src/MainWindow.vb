@@ -33,17 +33,13 @@ Public Class MainWindow
     Public Sub New()
         InitializeComponent()
         Me.CenterToScreen()
-        Dim layoutList As List(Of String) = New List(Of String)
+        Dim layoutList As New List(Of String)
 
         If File.Exists("Layout.txt") Then
-            Using reader As New StreamReader("Layout.txt")
-
-                ' The whole file text is used as the layout number and kept for restoring.
-                Dim layoutNr As String = File.ReadAllText("Layout.txt")
-                layoutList = LayOutRestore.ReturnLayOutNumber(Me, layoutNr)
-                HowToRestoreLayout = layoutNr
-                reader.Dispose()
-            End Using
+            ' The whole file text is used as the layout number and kept for restoring.
+            Dim layoutNr As String = File.ReadAllText("Layout.txt")
+            layoutList = LayOutRestore.ReturnLayOutNumber(Me, layoutNr)
+            HowToRestoreLayout = layoutNr
 
 
         End If
@@ -64,21 +60,19 @@ Public Class MainWindow
         Content = keypad.ToString
         FilePath = path
 
-        Me.Text = Content & " " + path.ToString
+        Me.Text = Content & " " + path
         ' Saves only for the control named "layout" and only after a save menu click armed
         ' WriteToFile. The flag is cleared after one save, so each click saves once.
         If keypad.Name = "layout" And WriteToFile Then
             Using writer As New StreamWriter("Layout.txt", False)
                 writer.Write(NrToWrite)
                 keypad.SaveLayout()
-                KL.HowToRestoreLayout = path.ToString()
-                writer.Dispose()
                 TellMicrocontroller.SendMessage("New Layout Saved", pb, tb)
                 WriteToFile = False
 
 
             End Using
-            KL.HowToRestoreLayout = path.ToString()
+            KL.HowToRestoreLayout = path
         End If
     End Sub
     Private Sub detectKeyPress(sender As Object, keypad As PS4KeyboardState) Handles PS4KB.KeyPressed, KL.KeyPressed
