@@ -5,7 +5,7 @@ Module LayOutRestore
     ''' <summary>
     ''' The key names of saved layout layoutNr, one a line in LayoutN.txt; empty when there is none.
     ''' </summary>
-    Public Function ReturnLayOutNumber(window As MainWindow, layoutNr As String) As List(Of String)
+    Public Function ReturnLayOut(window As MainWindow, layoutNr As String) As List(Of String)
         Dim path As String = "Layout" & layoutNr & ".txt"
         If Not File.Exists(path) Then
             Return New List(Of String)

@@ -38,7 +38,7 @@ Public Class MainWindow
         If File.Exists("Layout.txt") Then
             ' The whole file text is used as the layout number and kept for restoring.
             Dim layoutNr As String = File.ReadAllText("Layout.txt")
-            layoutList = LayOutRestore.ReturnLayOutNumber(Me, layoutNr)
+            layoutList = LayOutRestore.ReturnLayOut(Me, layoutNr)
             HowToRestoreLayout = layoutNr
 
 
